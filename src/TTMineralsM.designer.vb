@@ -1,0 +1,80 @@
+Partial Class TTMineralsM
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents MRefineButton As System.Windows.Forms.Button
+    Friend WithEvents gboxStandingSkill As System.Windows.Forms.GroupBox
+    Friend WithEvents lblStatStanding As System.Windows.Forms.Label
+    Friend WithEvents lblRefEff As System.Windows.Forms.Label
+    Friend WithEvents MStationEquipBox As System.Windows.Forms.ComboBox
+    Friend WithEvents MRefEffBox As System.Windows.Forms.ComboBox
+    Friend WithEvents MRefLvlBox As System.Windows.Forms.ComboBox
+    Friend WithEvents lblStatEquip As System.Windows.Forms.Label
+    Friend WithEvents lblRefLvl As System.Windows.Forms.Label
+    Friend WithEvents gboxResultWindowM As System.Windows.Forms.GroupBox
+    Friend WithEvents lblTotalIskAdd As System.Windows.Forms.Label
+    Friend WithEvents TotalIskValueBoxM As System.Windows.Forms.TextBox
+    Friend WithEvents Label73 As System.Windows.Forms.Label
+    Friend WithEvents Label72 As System.Windows.Forms.Label
+    Friend WithEvents Label71 As System.Windows.Forms.Label
+    Friend WithEvents Label70 As System.Windows.Forms.Label
+    Friend WithEvents Label69 As System.Windows.Forms.Label
+    Friend WithEvents Mexallon As System.Windows.Forms.Label
+    Friend WithEvents Label67 As System.Windows.Forms.Label
+    Friend WithEvents lblTotalIsk As System.Windows.Forms.Label
+    Friend WithEvents lblBaseIsk As System.Windows.Forms.Label
+    Friend WithEvents lblLoss As System.Windows.Forms.Label
+    Friend WithEvents Label63 As System.Windows.Forms.Label
+    Friend WithEvents MorphIskFinalBoxM As System.Windows.Forms.TextBox
+    Friend WithEvents MegaIskFinalBoxM As System.Windows.Forms.TextBox
+    Friend WithEvents ZydIskFinalBoxM As System.Windows.Forms.TextBox
+    Friend WithEvents NocxIskFinalBoxM As System.Windows.Forms.TextBox
+    Friend WithEvents IsoIskFinalBoxM As System.Windows.Forms.TextBox
+    Friend WithEvents MexaIskFinalBoxM As System.Windows.Forms.TextBox
+    Friend WithEvents PyerIskFinalBoxM As System.Windows.Forms.TextBox
+    Friend WithEvents MWMorphBox As System.Windows.Forms.TextBox
+    Friend WithEvents MWMegaBox As System.Windows.Forms.TextBox
+    Friend WithEvents MWZydBox As System.Windows.Forms.TextBox
+    Friend WithEvents MWNocxBox As System.Windows.Forms.TextBox
+    Friend WithEvents MWIsoBox As System.Windows.Forms.TextBox
+    Friend WithEvents MWMexaBox As System.Windows.Forms.TextBox
+    Friend WithEvents MWPyerBox As System.Windows.Forms.TextBox
+    Friend WithEvents MRMorphBox As System.Windows.Forms.TextBox
+    Friend WithEvents MRMegaBox As System.Windows.Forms.TextBox
+    Friend WithEvents MRZydBox As System.Windows.Forms.TextBox
+    Friend WithEvents MRNocxBox As System.Windows.Forms.TextBox
+    Friend WithEvents MRIsoBox As System.Windows.Forms.TextBox
+    Friend WithEvents MRMexaBox As System.Windows.Forms.TextBox
+    Friend WithEvents MRPyerBox As System.Windows.Forms.TextBox
+    Friend WithEvents TritIskFinalBoxM As System.Windows.Forms.TextBox
+    Friend WithEvents MWTritBox As System.Windows.Forms.TextBox
+    Friend WithEvents MRTritBox As System.Windows.Forms.TextBox
+    Friend WithEvents gboxMinerals As System.Windows.Forms.GroupBox
+    Friend WithEvents MResetButton As System.Windows.Forms.Button
+    Friend WithEvents lblMineralSkill As System.Windows.Forms.Label
+    Friend WithEvents MMercoSkillBox As System.Windows.Forms.ComboBox
+    Friend WithEvents MArkoSkillBox As System.Windows.Forms.ComboBox
+    Friend WithEvents MBistotSkillBox As System.Windows.Forms.ComboBox
+    Friend WithEvents MCrokSkillBox As System.Windows.Forms.ComboBox
+    Friend WithEvents MSpodSkillBox As System.Windows.Forms.ComboBox
+    Friend WithEvents MOchreSkillBox As System.Windows.Forms.ComboBox
+    Friend WithEvents MGneissSkillBox As System.Windows.Forms.ComboBox
+    Friend WithEvents MHedbeSkillBox As System.Windows.Forms.ComboBox
+    Friend WithEvents MHemoSkillBox As System.Windows.Forms.ComboBox
+    Friend WithEvents MJaspetSkillBox As System.Windows.Forms.ComboBox
+    Friend WithEvents MOmberSkillBox As System.Windows.Forms.ComboBox
+    Friend WithEvents MKernSkillBox As System.Windows.Forms.ComboBox
+    Friend WithEvents MPlagioSkillBox As System.Windows.Forms.ComboBox
+    Friend WithEvents MPyroSkillBox As System.Windows.Forms.ComboBox
+    Friend WithEvents MScorSkillBox As System.Windows.Forms.ComboBox
+    Friend WithEvents MVeldSkillBox As System.Windows.Forms.ComboBox
+
+    Friend WithEvents lblYield10 As System.Windows.Forms.Label
+    Friend WithEvents lblYield5 As System.Windows.Forms.Label
+    Friend WithEvents lblYield0 As System.Windows.Forms.Label
+
+    Friend WithEvents MMerco10Box As System.Windows.Forms.TextBox
+    Friend WithEvents MArko10Box As System.Windows.Forms.TextBox
+    Friend WithEvents MBistot10Box As System.Windows.Forms.TextBox
+    Friend WithEvents MCrok10Box As System.Windows.Forms.TextBox
+
+End Class
