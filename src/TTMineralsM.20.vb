@@ -296,14 +296,14 @@ Partial Public Class TTMineralsM
 
             OK_Button.Text = "Cancel"
         Else
-            If rownum > dtt2.Rows.Count - 1 Then
+            If rownum2 > dtt2.Rows.Count - 1 Then
 
                 saveButt.Enabled = False
 
                 OK_Button.Text = "Add"
             Else
 
-                rownum = 0
+                rownum2 = 0
                 ShowSkill()
 
                 saveButt.Enabled = False

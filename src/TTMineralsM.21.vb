@@ -20,7 +20,7 @@ Partial Public Class TTMineralsM
             modifButt.Enabled = False
             deleteButt.Enabled = False
         Else
-            rownum = 0
+            rownum2 = 0
             Call ShowSkill()
             modifButt.Enabled = True
             deleteButt.Enabled = True
@@ -156,7 +156,7 @@ Partial Public Class TTMineralsM
         dtt2 = dts2.Tables("tblNick")
 
         ' After the reload, the first profile is shown.
-        rownum = 0
+        rownum2 = 0
 
         Call ShowSkill()
 

@@ -14,6 +14,7 @@ Public Module Ui
     Private ReadOnly Work As New BlockingCollection(Of Action)
     Private Worker As Thread
     Private Dialog As OpenFileDialog
+    Private Answered As Boolean
 
     Public ReadOnly Messages As New List(Of String)
     Public FileAnswer As String
@@ -67,8 +68,10 @@ Public Module Ui
                 Open.Close()
             End If
         Next
-        If Dialog IsNot Nothing AndAlso CType(Field(Dialog, "form"), Form).Visible Then
+        Dim Showing As Boolean = Dialog IsNot Nothing AndAlso CType(Field(Dialog, "form"), Form).Visible
+        If Showing And Not Answered Then
             FileDialogs += 1
+            Answered = True
             If FileAnswer Is Nothing Then
                 CType(Field(Dialog, "cancelButton"), Button).PerformClick()
             Else
@@ -96,6 +99,7 @@ Public Module Ui
                 EveMinerTool.My.MyProject.Forms.frmMainMDI = Nothing
                 Main = EveMinerTool.My.MyProject.Forms.frmMainMDI
                 Dialog = Main.odlgTextFile
+                AddHandler CType(Field(Dialog, "form"), Form).VisibleChanged, Sub(Shown, e) Answered = Answered And CType(Shown, Form).Visible
                 Main.Show()
                 Application.DoEvents()
             End Sub)
