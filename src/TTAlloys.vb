@@ -146,13 +146,13 @@ Public Class TTAlloys
 
         ' variable facultatives
 
-        Var.SMFeeTax = Val(SMFeeTaxBox.Text)
+        Var.ACFeeTax = Val(SMFeeTaxBox.Text)
         ' The fee tax is a percent, held within 0 to 100. It is read from Text, so a value typed
         ' but not yet committed still counts.
-        If Var.SMFeeTax > 100.0 Then
-            Var.SMFeeTax = 100.0
-        ElseIf Var.SMFeeTax <= 0.0 Then
-            Var.SMFeeTax = 0.0
+        If Var.ACFeeTax > 100.0 Then
+            Var.ACFeeTax = 100.0
+        ElseIf Var.ACFeeTax <= 0.0 Then
+            Var.ACFeeTax = 0.0
         End If
         '---------------------
         If Station_Standing_C.Value > 10 Then
@@ -164,7 +164,7 @@ Public Class TTAlloys
         End If
         ' The fee itself is read again from Station_Standing_C.Value in VariablesConstantes_Ore,
         ' not from this field.
-        Var.StationStandingOre = Station_Standing_C.Value
+        Var.ACStationStanding = Station_Standing_C.Value
         '---------------------
 
         Call CrystalListCase()
@@ -1026,8 +1026,8 @@ Public Class TTAlloys
 
     Public Sub MoteurFinal_Ore()
         'facultatif
-        If Var.SMFeeTax > 0.0 Then
-            Var.Station_Fee = Var.SMFeeTax
+        If Var.ACFeeTax > 0.0 Then
+            Var.Station_Fee = Var.ACFeeTax
         End If
 
         ' Final_Ref_Ore is set to 1.0 by every case, so the batch count is the whole number of

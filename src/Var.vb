@@ -10,6 +10,18 @@ Public Class Var
 
     Public Shared ACFeeTax, ACStationStanding As Double
 
+    'Alloys and compounds (TTAlloys)
+    Public Shared AlloysVersion As String
+    Public Shared Montant_c, VolM3_c, RefinedM3_c, RefiningLvl_c, RefiningEfficiency_c, OreSkill As Double
+    Public Shared Base_TritV_Ore, Base_PyerV_Ore, Base_MexaV_Ore, Base_IsoV_Ore, Base_NocxV_Ore, Base_ZydV_Ore, Base_MegaV_Ore, Base_MorphV_Ore As Double
+    Public Shared Base_TritY_Ore, Base_PyerY_Ore, Base_MexaY_Ore, Base_IsoY_Ore, Base_NocxY_Ore, Base_ZydY_Ore, Base_MegaY_Ore, Base_MorphY_Ore As Double
+    Public Shared Gros_TritY_Ore, Gros_PyerY_Ore, Gros_MexaY_Ore, Gros_IsoY_Ore, Gros_NocxY_Ore, Gros_ZydY_Ore, Gros_MegaY_Ore, Gros_MorphY_Ore As Double
+    Public Shared RTrit_ore, RPyer_ore, RMexa_Ore, RIso_Ore, RNocx_Ore, RZyd_Ore, RMega_Ore, RMorph_Ore As Double
+    Public Shared WTrit_c, WPyer_c, WMexa_c, WIso_c, WNocx_c, WZyd_c, WMega_c, WMorph_c As Double
+    Public Shared RTritIsk, RPyerIsk, RMexaIsk, RIsoIsk, RNocxIsk, RZydIsk, RMegaIsk, RMorphIsk As Double
+    Public Shared TritIskBase_c, PyerIskBase_c, MexaIskBase_c, IsoIskBase_c, NocxIskBase_c, ZydIskBase_c, MegaIskBase_c, MorphIskBase_c As Double
+    Public Shared TritIskFinal_c, PyerIskFinal_c, MexaIskFinal_c, IsoIskFinal_c, NocxIskFinal_c, ZydIskFinal_c, MegaIskFinal_c, MorphIskFinal_c, TotalIskValue_c As Double
+
     ''' <summary>
     ''' RT1 to RT105 are separate fields, not an array, so they cannot be filled or cleared in a
     ''' loop; each one is set and read by its name. They start as Nothing, and calling any String
@@ -426,6 +438,13 @@ Public Class Var
     ''' VB.NET every name in a declaration list takes the As type at its end.
     ''' </summary>
     Public Shared ChoosedLang, LangPath, lg1, lg2, lg3, lg4, lg5, lg6, lg7, lg8, lg9, lg10, lg11, lg12, lg13, lg14, lg15, lg16, lg17, lg18, lg19, lg20, lg21, lg22, lg23, lg24, lg25, lg26, lg27, lg28, lg29, lg30, lg31, lg32, lg33, lg34, lg35, lg36, lg37, lg38, lg39, lg40, lg41, lg42, lg43, lg44, lg45, lg46, lg47, lg48, lg49, lg50, lg51, lg52, lg53, lg54, lg55, lg56, lg57, lg58, lg59, lg60, lg61, lg62, lg63, lg64, lg65, lg66, lg67, lg68, lg69, lg70, lg71, lg72, lg73, lg74, lg75, lg76, lg77, lg78, lg79, lg80, lg81, lg82, lg83, lg84, lg85, lg86, lg87, lg88, lg89, lg90, lg91, lg92, lg93, lg94, lg95, lg96, lg97, lg98, lg99, lg100, lg101, lg102, lg103, lg104, lg105, lg106, lg107, lg108, lg109, lg110, lg111, lg112, lg113, lg114, lg115, lg116, lg117, lg118, lg119, lg120, lg121, lg122, lg123, lg124, lg125, lg126, lg127, lg128, lg129, lg130, lg131, lg132, lg133, lg134, lg135, lg136, lg137, lg138, lg139, lg140, lg141, lg142, lg143, lg144, lg145, lg146, lg147, lg148, lg149, lg150 As String
+
+    ''' <summary>
+    ''' The text that Lang loaded into the field lgN, for the forms that ask for it by number.
+    ''' </summary>
+    Public Shared Function lg(ByVal n As Integer) As String
+        Return CStr(GetType(Var).GetField("lg" & n).GetValue(Nothing))
+    End Function
 
     'Pour mes variables BDDs
     Public Shared dts As New DataSet 'pour fichier BDD standard

@@ -39,6 +39,7 @@ Partial Class frmMainMDI
         Me.RightToolStripPanel = New System.Windows.Forms.ToolStripPanel
         Me.LeftToolStripPanel = New System.Windows.Forms.ToolStripPanel
         Me.ContentPanel = New System.Windows.Forms.ToolStripContentPanel
+        Me.NotifyIcon = New System.Windows.Forms.NotifyIcon(Me.components)
         Me.MenuStrip.SuspendLayout()
         Me.ToolStrip.SuspendLayout()
         Me.SuspendLayout()
@@ -140,6 +141,11 @@ Partial Class frmMainMDI
         'odlgTextFile
         '
         '
+        'NotifyIcon
+        '
+        Me.NotifyIcon.Icon = CType(resources.GetObject("NotifyIcon.Icon"), System.Drawing.Icon)
+        Me.NotifyIcon.Text = "Eve Miner Tool"
+        '
         'BottomToolStripPanel
         '
         Me.BottomToolStripPanel.Location = New System.Drawing.Point(0, 0)
@@ -217,5 +223,6 @@ Partial Class frmMainMDI
     Friend WithEvents LeftToolStripPanel As System.Windows.Forms.ToolStripPanel
     Friend WithEvents ContentPanel As System.Windows.Forms.ToolStripContentPanel
     Friend WithEvents CheckForNewVersionToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents NotifyIcon As System.Windows.Forms.NotifyIcon
 
 End Class

@@ -379,6 +379,20 @@ Public Class frmMainMDI
     End Sub
 
 
+    ' Loads an .xml language file (root emt, element lang, children lg1 to lg150), as frmOptions
+    ' lists them, into the lg fields, then applies the main window's texts as Lang does.
+    Public Shared Sub lang2()
+        Dim LangXml As New System.Xml.XmlDocument
+        LangXml.Load(ChoosedLang)
+        For Each Entry As System.Xml.XmlNode In LangXml("emt")("lang").ChildNodes
+            GetType(Var).GetField(Entry.Name)?.SetValue(Nothing, Entry.InnerText)
+        Next
+        frmMainMDI.HelpToolStripMenuItem.Text = lg48
+        frmMainMDI.VersionToolStripMenuItem.Text = lg49
+        frmMainMDI.AboutToolStripMenuItem1.Text = lg50
+    End Sub
+
+
     'Badly Formed Config : Reset to Defaut Lang
     Public Shared Sub DataErr()
         dtr = dts.Tables("tblData").Rows(rownum)

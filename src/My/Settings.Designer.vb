@@ -38,6 +38,42 @@ Namespace My
                 Return defaultInstance
             End Get
         End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("100")>  _
+        Public Property Opacity() As Integer
+            Get
+                Return CType(Me("Opacity"),Integer)
+            End Get
+            Set
+                Me("Opacity") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("0")>  _
+        Public Property Tray() As Integer
+            Get
+                Return CType(Me("Tray"),Integer)
+            End Get
+            Set
+                Me("Tray") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("0")>  _
+        Public Property UpdateEMT() As Integer
+            Get
+                Return CType(Me("UpdateEMT"),Integer)
+            End Get
+            Set
+                Me("UpdateEMT") = value
+            End Set
+        End Property
     End Class
 End Namespace
 
