@@ -6,13 +6,6 @@ Public Class ConfigTests
         Return Db.Tables("tblData").Rows(0)(column)
     End Function
 
-    Private Shared Function LangCopy(ByVal firstLine As String) As String
-        Dim Lines As String() = File.ReadAllLines(LangFile)
-        Lines(0) = firstLine
-        LangCopy = Path.Combine(Path.GetTempPath, Guid.NewGuid.ToString & ".emt")
-        File.WriteAllLines(LangCopy, Lines)
-    End Function
-
     <Theory>
     <InlineData(True)>
     <InlineData(False)>
@@ -34,14 +27,14 @@ Public Class ConfigTests
 
     <Fact>
     Public Sub LanguageFileWithWrongFirstLineIsRefused()
-        Dim Main As frmMainMDI = Start(language:=LangCopy("LangFile for EMT1.3"))
+        Dim Main As frmMainMDI = Start(language:=LangFileWith(1, "LangFile for EMT1.3"))
         Assert.Equal({"Incorrect Lang File"}, Messages)
         Assert.Equal("Check for new version", Main.CheckForNewVersionToolStripMenuItem.Text)
     End Sub
 
     <Fact>
     Public Sub MovedLanguageFileIsAskedForAgain()
-        Dim Moved As String = LangCopy("LangFile for EMT1.4")
+        Dim Moved As String = LangFileWith(1, "LangFile for EMT1.4")
         Start(language:=Moved)
         File.Delete(Moved)
         Start(fresh:=False, language:=LangFile)

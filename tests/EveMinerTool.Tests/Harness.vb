@@ -105,4 +105,12 @@ Public Module Ui
             End Sub)
         Return Main
     End Function
+
+    ''' <summary>A copy of the English language file in the temporary folder, with line number changed to text.</summary>
+    Public Function LangFileWith(ByVal number As Integer, ByVal text As String) As String
+        Dim Lines As String() = File.ReadAllLines(LangFile)
+        Lines(number - 1) = text
+        LangFileWith = Path.Combine(Path.GetTempPath, Guid.NewGuid.ToString & ".emt")
+        File.WriteAllLines(LangFileWith, Lines)
+    End Function
 End Module

@@ -101,10 +101,7 @@ Public Class IceTests
     <Fact>
     Public Sub LanguageMenuLoadsChosenFile()
         Dim Ice As TTMineralsI = Open()
-        Dim Lines As String() = File.ReadAllLines(LangFile)
-        Lines(31) = "Glace"
-        Dim Other As String = Path.Combine(Path.GetTempPath, Guid.NewGuid.ToString & ".emt")
-        File.WriteAllLines(Other, Lines)
+        Dim Other As String = LangFileWith(32, "Glace")
         FileAnswer = Other
         FileDialogs = 0
         Run(Sub() Ice.LanguagesToolStripMenuItem.PerformClick())

@@ -210,10 +210,7 @@ Public Class MineralsTests
     <Fact>
     Public Sub LanguageMenuLoadsChosenFile()
         Dim Minerals As TTMineralsM = Open()
-        Dim Lines As String() = File.ReadAllLines(LangFile)
-        Lines(18) = "Raffiner"
-        Dim Other As String = Path.Combine(Path.GetTempPath, Guid.NewGuid.ToString & ".emt")
-        File.WriteAllLines(Other, Lines)
+        Dim Other As String = LangFileWith(19, "Raffiner")
         FileAnswer = Other
         FileDialogs = 0
         Run(Sub() Minerals.LanguagesToolStripMenuItem.PerformClick())
