@@ -83,21 +83,21 @@ Namespace Global.System.Data.OleDb
             Dim Stored As DataTable = Db.Tables(SelectCommand.SourceTable)
             Dim Key As DataColumn = Stored.PrimaryKey(0)
             For Each Row As DataRow In Changes.Rows
-                Select Case Row.RowState
-                    Case DataRowState.Added
-                        Dim NewRow As DataRow = Stored.NewRow
-                        For Each Column As DataColumn In Changes.Columns
-                            If Column.ColumnName <> Key.ColumnName Then NewRow(Column.ColumnName) = Row(Column)
-                        Next
-                        Stored.Rows.Add(NewRow)
-                    Case DataRowState.Modified
-                        Dim Match As DataRow = Stored.Rows.Find(Row(Key.ColumnName, DataRowVersion.Original))
-                        For Each Column As DataColumn In Changes.Columns
-                            If Column.ColumnName <> Key.ColumnName Then Match(Column.ColumnName) = Row(Column)
-                        Next
-                    Case DataRowState.Deleted
-                        Stored.Rows.Find(Row(Key.ColumnName, DataRowVersion.Original)).Delete()
-                End Select
+                Dim Target As DataRow
+                If Row.RowState = DataRowState.Added Then
+                    Target = Stored.NewRow
+                Else
+                    Target = Stored.Rows.Find(Row(Key.ColumnName, DataRowVersion.Original))
+                End If
+                If Row.RowState = DataRowState.Deleted Then
+                    Target.Delete()
+                    Continue For
+                End If
+                ' The stored key stays as it is; a new row takes the next one.
+                For Each Column As DataColumn In Changes.Columns
+                    If Column.ColumnName <> Key.ColumnName Then Target(Column.ColumnName) = Row(Column)
+                Next
+                If Row.RowState = DataRowState.Added Then Stored.Rows.Add(Target)
             Next
             Db.WriteXml(SelectCommand.Connection.DataSource, XmlWriteMode.WriteSchema)
             dataSet.Tables(srcTable).AcceptChanges()
