@@ -1,9 +1,7 @@
 Public Class ConfigTests
 
     Private Shared Function Stored(ByVal column As String) As Object
-        Dim Db As New DataSet
-        Db.ReadXml(DataFile)
-        Return Db.Tables("tblData").Rows(0)(column)
+        Return StoredTable("tblData").Rows(0)(column)
     End Function
 
     <Theory>

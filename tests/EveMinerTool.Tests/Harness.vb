@@ -106,6 +106,23 @@ Public Module Ui
         Return Main
     End Function
 
+    ''' <summary>Clicks a toolbar button or menu item of the main window and returns the window it opened.</summary>
+    Public Function OpenChild(Of T As Form)(ByVal main As frmMainMDI, ByVal item As ToolStripItem) As T
+        Dim Window As T = Nothing
+        Run(Sub()
+                item.PerformClick()
+                Window = main.MdiChildren.OfType(Of T).Single
+            End Sub)
+        Return Window
+    End Function
+
+    ''' <summary>A table as the data file holds it now.</summary>
+    Public Function StoredTable(ByVal name As String) As DataTable
+        Dim Db As New DataSet
+        Db.ReadXml(DataFile)
+        Return Db.Tables(name)
+    End Function
+
     ''' <summary>A copy of the English language file in the temporary folder, with line number changed to text.</summary>
     Public Function LangFileWith(ByVal number As Integer, ByVal text As String) As String
         Dim Lines As String() = File.ReadAllLines(LangFile)

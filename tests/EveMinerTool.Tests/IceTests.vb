@@ -3,12 +3,7 @@ Public Class IceTests
     ' Starts the program and opens the Ice Refining window from the main window's toolbar.
     Private Shared Function Open() As TTMineralsI
         Dim Main As frmMainMDI = Start(language:=LangFile)
-        Dim Window As TTMineralsI = Nothing
-        Run(Sub()
-                Main.SIce.PerformClick()
-                Window = Main.MdiChildren.OfType(Of TTMineralsI).Single
-            End Sub)
-        Return Window
+        Return OpenChild(Of TTMineralsI)(Main, Main.SIce)
     End Function
 
     <Fact>

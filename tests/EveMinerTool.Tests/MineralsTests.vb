@@ -3,13 +3,7 @@ Public Class MineralsTests
     ' Starts the program and opens the Minerals Refining window from the main window's toolbar.
     Private Shared Function Open(Optional ByRef main As frmMainMDI = Nothing) As TTMineralsM
         main = Start(language:=LangFile)
-        Dim Window As TTMineralsM = Nothing
-        Dim Parent As frmMainMDI = main
-        Run(Sub()
-                Parent.MMinerals.PerformClick()
-                Window = Parent.MdiChildren.OfType(Of TTMineralsM).Single
-            End Sub)
-        Return Window
+        Return OpenChild(Of TTMineralsM)(main, main.MMinerals)
     End Function
 
     <Fact>
@@ -121,9 +115,7 @@ Public Class MineralsTests
     End Sub
 
     Private Shared Function StoredNicks() As String()
-        Dim Db As New DataSet
-        Db.ReadXml(DataFile)
-        Return Db.Tables("tblNick").Rows.Cast(Of DataRow).Select(Function(Row) CStr(Row("nick"))).ToArray
+        Return StoredTable("tblNick").Rows.Cast(Of DataRow).Select(Function(Row) CStr(Row("nick"))).ToArray
     End Function
 
     <Fact>

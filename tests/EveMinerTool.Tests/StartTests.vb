@@ -60,11 +60,7 @@ Public Class StartTests
         End If
         Try
             Dim Main As frmMainMDI = Start(language:=LangFile)
-            Dim Check As frmcheckver = Nothing
-            Run(Sub()
-                    Main.CheckForNewVersionToolStripMenuItem.PerformClick()
-                    Check = Main.MdiChildren.OfType(Of frmcheckver).Single
-                End Sub)
+            Dim Check As frmcheckver = OpenChild(Of frmcheckver)(Main, Main.CheckForNewVersionToolStripMenuItem)
             Assert.Equal("Installed version : 1.4.0.0", Check.lblInstalled.Text)
             Return Check
         Finally
