@@ -1118,10 +1118,9 @@ Public Class TTAlloys
         Try
             xdoc.Load("http://www.phoenix-industries.org/evemonprices.xml")
         Catch ex As Exception
-            ' When loading fails, the message is shown and the next block still runs. On the empty
-            ' document xdoc("minerals") is Nothing, so the loop throws, the exception is caught
-            ' and the prices stay as they were.
+            ' When loading fails, the message is shown and the prices stay as they were.
             MsgBox(Var.lg(111), MsgBoxStyle.Critical)
+            Exit Sub
         End Try
 
         Try
@@ -1153,6 +1152,7 @@ Public Class TTAlloys
             MegaIskBaseBox_C.Value = Megacyte
             MorphIskBaseBox_C.Value = Morphite
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
     '-----------------------------------------------------------------------------
@@ -1164,13 +1164,14 @@ Public Class TTAlloys
             xdoc.Load("http://eve-central.com/api/evemon")
         Catch ex As Exception
             MsgBox(Var.lg(111), MsgBoxStyle.Critical)
+            Exit Sub
         End Try
         Try
 
             Dim priceList As New Dictionary(Of String, String)
             For Each element As Xml.XmlNode In xdoc("minerals")
                 ' A mineral name that appears twice keeps its last price. A missing "name" or
-                ' "price" child throws, and the exception is caught below with no message.
+                ' "price" child throws, and the exception is caught below and its message shown.
                 priceList(element("name").InnerText) = element("price").InnerText
             Next
 
@@ -1195,6 +1196,7 @@ Public Class TTAlloys
             MegaIskBaseBox_C.Value = Megacyte
             MorphIskBaseBox_C.Value = Morphite
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
 
 
