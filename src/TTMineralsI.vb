@@ -147,6 +147,7 @@ Public Class TTMineralsI
         frmMainMDI.Lang()
         Thread.CurrentThread.CurrentCulture = New CultureInfo(lg2)
         LangSI()
+        ToolTipSet()
     End Sub
 #End Region
 #Region "Config,Save,Load"
@@ -244,7 +245,7 @@ Public Class TTMineralsI
                 Final_Ref_Ice = Ice_Ref
                 MoteurFinal_Ice()
                 ' This is ice volume at 1000 m³ per unit; for example, 10 units give 10,000.
-                VolM3_Ice = CDbl(MontantIce.Text) * VolM3Base_Ice
+                VolM3_Ice = Montant_Ice * VolM3Base_Ice
                 ' This is the total product units times 0.01; for example, 415 units in all give
                 ' 4.15.
                 RefinedM3_Ice = (RHwater + RLiOzone + RStront + _
@@ -271,7 +272,7 @@ Public Class TTMineralsI
                 MoteurCalcul_Ice()
                 Final_Ref_Ice = Ice_Ref
                 MoteurFinal_Ice()
-                VolM3_Ice = CDbl(MontantIce.Text) * VolM3Base_Ice
+                VolM3_Ice = Montant_Ice * VolM3Base_Ice
                 RefinedM3_Ice = (RHwater + RLiOzone + RStront + _
                                     ROxyIso + RHelIso + RNitroIso + _
                                     RHydroIso) * 0.01
@@ -294,7 +295,7 @@ Public Class TTMineralsI
                 MoteurCalcul_Ice()
                 Final_Ref_Ice = Ice_Ref
                 MoteurFinal_Ice()
-                VolM3_Ice = CDbl(MontantIce.Text) * VolM3Base_Ice
+                VolM3_Ice = Montant_Ice * VolM3Base_Ice
                 RefinedM3_Ice = (RHwater + RLiOzone + RStront + _
                                     ROxyIso + RHelIso + RNitroIso + _
                                     RHydroIso) * 0.01
@@ -317,7 +318,7 @@ Public Class TTMineralsI
                 MoteurCalcul_Ice()
                 Final_Ref_Ice = Ice_Ref
                 MoteurFinal_Ice()
-                VolM3_Ice = CDbl(MontantIce.Text) * VolM3Base_Ice
+                VolM3_Ice = Montant_Ice * VolM3Base_Ice
                 RefinedM3_Ice = (RHwater + RLiOzone + RStront + _
                                     ROxyIso + RHelIso + RNitroIso + _
                                     RHydroIso) * 0.01
@@ -340,7 +341,7 @@ Public Class TTMineralsI
                 MoteurCalcul_Ice()
                 Final_Ref_Ice = Ice_Ref
                 MoteurFinal_Ice()
-                VolM3_Ice = CDbl(MontantIce.Text) * VolM3Base_Ice
+                VolM3_Ice = Montant_Ice * VolM3Base_Ice
                 RefinedM3_Ice = (RHwater + RLiOzone + RStront + _
                                     ROxyIso + RHelIso + RNitroIso + _
                                     RHydroIso) * 0.01
@@ -362,7 +363,7 @@ Public Class TTMineralsI
                 MoteurCalcul_Ice()
                 Final_Ref_Ice = Ice_Ref
                 MoteurFinal_Ice()
-                VolM3_Ice = CDbl(MontantIce.Text) * VolM3Base_Ice
+                VolM3_Ice = Montant_Ice * VolM3Base_Ice
                 RefinedM3_Ice = (RHwater + RLiOzone + RStront + _
                                     ROxyIso + RHelIso + RNitroIso + _
                                     RHydroIso) * 0.01
@@ -385,7 +386,7 @@ Public Class TTMineralsI
                 MoteurCalcul_Ice()
                 Final_Ref_Ice = Ice_Ref
                 MoteurFinal_Ice()
-                VolM3_Ice = CDbl(MontantIce.Text) * VolM3Base_Ice
+                VolM3_Ice = Montant_Ice * VolM3Base_Ice
                 RefinedM3_Ice = (RHwater + RLiOzone + RStront + _
                                     ROxyIso + RHelIso + RNitroIso + _
                                     RHydroIso) * 0.01
@@ -408,7 +409,7 @@ Public Class TTMineralsI
                 MoteurCalcul_Ice()
                 Final_Ref_Ice = Ice_Ref
                 MoteurFinal_Ice()
-                VolM3_Ice = CDbl(MontantIce.Text) * VolM3Base_Ice
+                VolM3_Ice = Montant_Ice * VolM3Base_Ice
                 RefinedM3_Ice = (RHwater + RLiOzone + RStront + _
                                     ROxyIso + RHelIso + RNitroIso + _
                                     RHydroIso) * 0.01
@@ -429,7 +430,7 @@ Public Class TTMineralsI
                 MoteurCalcul_Ice()
                 Final_Ref_Ice = Ice_Ref
                 MoteurFinal_Ice()
-                VolM3_Ice = CDbl(MontantIce.Text) * VolM3Base_Ice
+                VolM3_Ice = Montant_Ice * VolM3Base_Ice
                 RefinedM3_Ice = (RHwater + RLiOzone + RStront + _
                                     ROxyIso + RHelIso + RNitroIso + _
                                     RHydroIso) * 0.01
@@ -450,7 +451,7 @@ Public Class TTMineralsI
                 MoteurCalcul_Ice()
                 Final_Ref_Ice = Ice_Ref
                 MoteurFinal_Ice()
-                VolM3_Ice = CDbl(MontantIce.Text) * VolM3Base_Ice
+                VolM3_Ice = Montant_Ice * VolM3Base_Ice
                 RefinedM3_Ice = (RHwater + RLiOzone + RStront + _
                                     ROxyIso + RHelIso + RNitroIso + _
                                     RHydroIso) * 0.01
@@ -473,7 +474,7 @@ Public Class TTMineralsI
                 MoteurCalcul_Ice()
                 Final_Ref_Ice = Ice_Ref
                 MoteurFinal_Ice()
-                VolM3_Ice = CDbl(MontantIce.Text) * VolM3Base_Ice
+                VolM3_Ice = Montant_Ice * VolM3Base_Ice
                 RefinedM3_Ice = (RHwater + RLiOzone + RStront + _
                                     ROxyIso + RHelIso + RNitroIso + _
                                     RHydroIso) * 0.01
@@ -496,7 +497,7 @@ Public Class TTMineralsI
                 MoteurCalcul_Ice()
                 Final_Ref_Ice = Ice_Ref
                 MoteurFinal_Ice()
-                VolM3_Ice = CDbl(MontantIce.Text) * VolM3Base_Ice
+                VolM3_Ice = Montant_Ice * VolM3Base_Ice
                 RefinedM3_Ice = (RHwater + RLiOzone + RStront + _
                                     ROxyIso + RHelIso + RNitroIso + _
                                     RHydroIso) * 0.01
@@ -560,10 +561,11 @@ Public Class TTMineralsI
         End If
     End Sub
     Public Sub TestMontant_Ice()
-        ' Ice_Ref is 1, so fewer than one unit is refused and the box is set to 0.
+        ' Ice_Ref is 1, so fewer than one unit is refused and the box and amount are set to 0.
         If Val(MontantIce.Text) < Ice_Ref Then
             MsgBox("Minimum " & Ice_Ref & " Units to refine", MsgBoxStyle.Information)
             MontantIce.Text = 0
+            Montant_Ice = 0
         End If
     End Sub
     Public Sub VariablesConstantes_Ice()
