@@ -95,7 +95,7 @@ Partial Public Class TTMineralsM
         Var.MVeld5 = Val(MVeld5Box.Text)
         Var.MVeld10 = Val(MVeld10Box.Text)
 
-        If Var.MVeld0 Or Var.MVeld5 Or Var.MVeld10 >= Var.VeldRef Then
+        If Var.MVeld0 >= Var.VeldRef Or Var.MVeld5 >= Var.VeldRef Or Var.MVeld10 >= Var.VeldRef Then
             Yield510Veld()
 
             MoteurCalculMVeld()
@@ -144,7 +144,7 @@ Partial Public Class TTMineralsM
         Var.MScor5 = Val(MScor5Box.Text)
         Var.MScor10 = Val(MScor10Box.Text)
 
-        If Var.MScor0 Or Var.MScor5 Or Var.MScor10 >= Var.ScorRef Then
+        If Var.MScor0 >= Var.ScorRef Or Var.MScor5 >= Var.ScorRef Or Var.MScor10 >= Var.ScorRef Then
             Yield510scor()
 
             MoteurCalculMScor()
@@ -185,7 +185,7 @@ Partial Public Class TTMineralsM
         Var.MPyro5 = Val(MPyro5Box.Text)
         Var.MPyro10 = Val(MPyro10Box.Text)
 
-        If Var.MPyro0 Or Var.MPyro5 Or Var.MPyro10 >= Var.PyroRef Then
+        If Var.MPyro0 >= Var.PyroRef Or Var.MPyro5 >= Var.PyroRef Or Var.MPyro10 >= Var.PyroRef Then
             Yield510Pyro()
 
             MoteurCalculMPyro()
@@ -226,7 +226,7 @@ Partial Public Class TTMineralsM
         Var.MPlagio10 = Val(MPlagio10Box.Text)
 
 
-        If Var.MPlagio0 Or Var.MPlagio5 Or Var.MPlagio10 >= Var.PlagioRef Then
+        If Var.MPlagio0 >= Var.PlagioRef Or Var.MPlagio5 >= Var.PlagioRef Or Var.MPlagio10 >= Var.PlagioRef Then
             Yield510Plagio()
 
             MoteurCalculMPlagio()
@@ -266,7 +266,7 @@ Partial Public Class TTMineralsM
         Var.MKern5 = Val(MKern5Box.Text)
         Var.MKern10 = Val(MKern10Box.Text)
 
-        If Var.MKern0 Or Var.MKern5 Or Var.MKern10 >= Var.KernRef Then
+        If Var.MKern0 >= Var.KernRef Or Var.MKern5 >= Var.KernRef Or Var.MKern10 >= Var.KernRef Then
             Yield510Kern()
 
             MoteurCalculMKern()
@@ -307,7 +307,7 @@ Partial Public Class TTMineralsM
         Var.MOmber5 = Val(MOmber5Box.Text)
         Var.MOmber10 = Val(MOmber10Box.Text)
 
-        If Var.MOmber0 Or Var.MOmber5 Or Var.MOmber10 >= Var.OmbRef Then
+        If Var.MOmber0 >= Var.OmbRef Or Var.MOmber5 >= Var.OmbRef Or Var.MOmber10 >= Var.OmbRef Then
             Yield510Omber()
 
             MoteurCalculMOmber()
@@ -348,7 +348,7 @@ Partial Public Class TTMineralsM
         Var.MJaspet5 = Val(MJaspet5Box.Text)
         Var.MJaspet10 = Val(MJaspet10Box.Text)
 
-        If Var.MJaspet0 Or Var.MJaspet5 Or Var.MJaspet10 >= Var.JaspRef Then
+        If Var.MJaspet0 >= Var.JaspRef Or Var.MJaspet5 >= Var.JaspRef Or Var.MJaspet10 >= Var.JaspRef Then
             Yield510Jaspet()
 
             MoteurCalculMJaspet()
@@ -389,7 +389,7 @@ Partial Public Class TTMineralsM
         Var.MHemo5 = Val(MHemo5Box.Text)
         Var.MHemo10 = Val(MHemo10Box.Text)
 
-        If Var.MHemo0 Or Var.MHemo5 Or Var.MHemo10 >= Var.HemoRef Then
+        If Var.MHemo0 >= Var.HemoRef Or Var.MHemo5 >= Var.HemoRef Or Var.MHemo10 >= Var.HemoRef Then
             Yield510Hemo()
 
             MoteurCalculMHemo()
@@ -430,7 +430,7 @@ Partial Public Class TTMineralsM
         Var.MHedbe5 = Val(MHedbe5Box.Text)
         Var.MHedbe10 = Val(MHedbe10Box.Text)
 
-        If Var.MHedbe0 Or Var.MHedbe5 Or Var.MHedbe10 >= Var.HedbRef Then
+        If Var.MHedbe0 >= Var.HedbRef Or Var.MHedbe5 >= Var.HedbRef Or Var.MHedbe10 >= Var.HedbRef Then
             Yield510Hedbe()
 
             MoteurCalculMHedbe()
@@ -471,7 +471,7 @@ Partial Public Class TTMineralsM
         Var.MGneiss5 = Val(MGneiss5Box.Text)
         Var.MGneiss10 = Val(MGneiss10Box.Text)
 
-        If Var.MGneiss0 Or Var.MGneiss5 Or Var.MGneiss10 >= Var.GneiRef Then
+        If Var.MGneiss0 >= Var.GneiRef Or Var.MGneiss5 >= Var.GneiRef Or Var.MGneiss10 >= Var.GneiRef Then
 
             Yield510Gneiss()
 
@@ -514,7 +514,7 @@ Partial Public Class TTMineralsM
         Var.MOchre5 = Val(MOchre5Box.Text)
         Var.MOchre10 = Val(MOchre10Box.Text)
 
-        If Var.MOchre0 Or Var.MOchre5 Or Var.MOchre10 >= Var.OchrRef Then
+        If Var.MOchre0 >= Var.OchrRef Or Var.MOchre5 >= Var.OchrRef Or Var.MOchre10 >= Var.OchrRef Then
 
 
             Yield510Ochre()
@@ -556,7 +556,7 @@ Partial Public Class TTMineralsM
         Var.MSpod5 = Val(MSpod5Box.Text)
         Var.MSpod10 = Val(MSpod10Box.Text)
 
-        If Var.MSpod0 Or Var.MSpod5 Or Var.MSpod10 >= Var.SpodRef Then
+        If Var.MSpod0 >= Var.SpodRef Or Var.MSpod5 >= Var.SpodRef Or Var.MSpod10 >= Var.SpodRef Then
             Yield510Spod()
 
             MoteurCalculMSpod()
@@ -596,7 +596,7 @@ Partial Public Class TTMineralsM
         Var.MCrok5 = Val(MCrok5Box.Text)
         Var.MCrok10 = Val(MCrok10Box.Text)
 
-        If Var.MCrok0 Or Var.MCrok5 Or Var.MCrok10 >= Var.CrokRef Then
+        If Var.MCrok0 >= Var.CrokRef Or Var.MCrok5 >= Var.CrokRef Or Var.MCrok10 >= Var.CrokRef Then
             Yield510Crok()
 
             MoteurCalculMCrok()
@@ -635,7 +635,7 @@ Partial Public Class TTMineralsM
         Var.MBistot5 = Val(MBistot5Box.Text)
         Var.MBistot10 = Val(MBistot10Box.Text)
 
-        If Var.MBistot0 Or Var.MBistot5 Or Var.MBistot10 >= Var.BistRef Then
+        If Var.MBistot0 >= Var.BistRef Or Var.MBistot5 >= Var.BistRef Or Var.MBistot10 >= Var.BistRef Then
             Yield510Bistot()
 
             MoteurCalculMBistot()
@@ -675,7 +675,7 @@ Partial Public Class TTMineralsM
         Var.MArko5 = Val(MArko5Box.Text)
         Var.MArko10 = Val(MArko10Box.Text)
 
-        If Var.MArko0 Or Var.MArko5 Or Var.MArko10 >= Var.ArkoRef Then
+        If Var.MArko0 >= Var.ArkoRef Or Var.MArko5 >= Var.ArkoRef Or Var.MArko10 >= Var.ArkoRef Then
             Yield510Arko()
 
             MoteurCalculMArko()
@@ -716,7 +716,7 @@ Partial Public Class TTMineralsM
         Var.MMerco10 = Val(MMerco10Box.Text)
 
 
-        If Var.MMerco0 Or Var.MMerco5 Or Var.MMerco10 >= Var.MercoRef Then
+        If Var.MMerco0 >= Var.MercoRef Or Var.MMerco5 >= Var.MercoRef Or Var.MMerco10 >= Var.MercoRef Then
             Yield510Merco()
 
             MoteurCalculMMerco()
