@@ -191,9 +191,14 @@ Public Class frmMainMDI
 
             Call Lang()
 
-            ' lg2 is filled by the recursive call above, so the language file's second line must
-            ' be a culture name. The culture is only set on this first-run path.
-            Threading.Thread.CurrentThread.CurrentCulture = New System.Globalization.CultureInfo(lg2)
+            ' lg2 is filled by the recursive call above, so the language file's second line should
+            ' be a culture name; otherwise the current culture is kept. The culture is only set on
+            ' this first-run path.
+            Try
+                Threading.Thread.CurrentThread.CurrentCulture = New System.Globalization.CultureInfo(lg2)
+            Catch ex As ArgumentException
+                MsgBox(ex.Message, MsgBoxStyle.Exclamation, frmMainMDI.Text)
+            End Try
 
         Else
             Try
