@@ -100,7 +100,8 @@ Public Class frmOptions
     End Sub
 
     Private Sub butRefreshDir_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles butSaveLang.Click
-        Dim froopy() As String = Directory.GetFiles(Application.StartupPath & "\lang\", "xml")
+        Dim selLang As String = comboLang.Text
+        Dim froopy() As String = Directory.GetFiles(Application.StartupPath & "\lang\", "*.xml")
 
         For i As Integer = 0 To froopy.Length - 1
             froopy(i) = Path.GetFileNameWithoutExtension(froopy(i))
@@ -110,7 +111,7 @@ Public Class frmOptions
         Dim dirlang As String = ""
         dirlang = Application.StartupPath.ToString & "\lang\"
         ChoosedLang = dirlang & comboLang.Text
-        ChoosedLang = dirlang & comboLang.Text & ".xml"
+        ChoosedLang = dirlang & selLang & ".xml"
         frmMainMDI.lang2()
         MsgBox(lg(39), MsgBoxStyle.Information)
         ' lg(2) must be a culture name CultureInfo accepts, otherwise this throws.
