@@ -8,7 +8,11 @@ Public Class TTMineralsI
  ByVal e As System.EventArgs) Handles MyBase.Load
         ' The culture is set before LoadDataSI so the stored prices, assigned as text, are read
         ' with that culture.
-        Thread.CurrentThread.CurrentCulture = New CultureInfo(lg2)
+        Try
+            Thread.CurrentThread.CurrentCulture = New CultureInfo(lg2)
+        Catch ex As ArgumentException
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, frmMainMDI.Text)
+        End Try
         ' LoadConfig sets the Show/Hide checks that ToolTipSet reads, and sets ChoosedLang before
         ' frmMainMDI.Lang is called.
         LoadConfig()
@@ -145,7 +149,11 @@ Public Class TTMineralsI
         End Try
         ' This runs even when the dialog is cancelled, reapplying whatever ChoosedLang holds.
         frmMainMDI.Lang()
-        Thread.CurrentThread.CurrentCulture = New CultureInfo(lg2)
+        Try
+            Thread.CurrentThread.CurrentCulture = New CultureInfo(lg2)
+        Catch ex As ArgumentException
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, frmMainMDI.Text)
+        End Try
         LangSI()
         ToolTipSet()
     End Sub

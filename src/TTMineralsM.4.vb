@@ -142,10 +142,14 @@ Partial Public Class TTMineralsM
          MsgBox(tmpex.Message, CType(MsgBoxStyle.OkOnly + MsgBoxStyle.Exclamation, MsgBoxStyle), frmMainMDI.Text)
       End Try
       Call frmMainMDI.Lang()
-      ' This runs after frmMainMDI.Lang(), so lg2 is read after that call. The CultureInfo
-      ' constructor throws if lg2 is not a valid culture name. The new culture changes how this
+      ' This runs after frmMainMDI.Lang(), so lg2 is read after that call. If lg2 is not a valid
+      ' culture name, its error is shown and the culture is kept. The new culture changes how this
       ' thread formats and parses numbers in CStr, CDec and similar conversions.
-      System.Threading.Thread.CurrentThread.CurrentCulture = New System.Globalization.CultureInfo(CStr(lg2))
+      Try
+         System.Threading.Thread.CurrentThread.CurrentCulture = New System.Globalization.CultureInfo(CStr(lg2))
+      Catch ex As ArgumentException
+         MsgBox(ex.Message, MsgBoxStyle.Exclamation, frmMainMDI.Text)
+      End Try
       Call LangMM()
    End Sub
    ''' <summary>
