@@ -151,6 +151,7 @@ Partial Public Class TTMineralsM
          MsgBox(ex.Message, MsgBoxStyle.Exclamation, frmMainMDI.Text)
       End Try
       Call LangMM()
+      Call TooltipSet()
    End Sub
    ''' <summary>
    ''' Restores the tooltip flag and language file path from the settings row and syncs the two menu
