@@ -31,6 +31,16 @@ Public Class ConfigTests
     End Sub
 
     <Fact>
+    Public Sub LanguageFileWithUnknownCultureKeepsTheCurrentOne()
+        Run(Sub() Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("fr-FR"))
+        Dim Main As frmMainMDI = Start(language:=LangFileWith(2, "xx-Nowhere"))
+        Assert.Single(Messages)
+        OpenChild(Of TTMineralsM)(Main, Main.MMinerals)
+        Assert.Equal(2, Messages.Count)
+        Run(Sub() Assert.Equal("fr-FR", Threading.Thread.CurrentThread.CurrentCulture.Name))
+    End Sub
+
+    <Fact>
     Public Sub MovedLanguageFileIsAskedForAgain()
         Dim Moved As String = LangFileWith(1, "LangFile for EMT1.4")
         Start(language:=Moved)

@@ -51,6 +51,22 @@ Public Class IceTests
     End Sub
 
     <Fact>
+    Public Sub RefineReadsTheAmountsNumberAndRefusesLessThanOneUnit()
+        Dim Ice As TTMineralsI = Open()
+        Run(Sub()
+                Ice.IceList.SelectedIndex = 0
+                Ice.MontantIce.Text = "10 units"
+                Ice.RefineButton_Ice.PerformClick()
+                Assert.Equal("415", Ice.HWaterBox_Ice.Text)
+                Ice.MontantIce.Text = "-5"
+                Ice.RefineButton_Ice.PerformClick()
+                Assert.Equal("0", Ice.MontantIce.Text)
+                Assert.Equal("0", Ice.HWaterBox_Ice.Text)
+            End Sub)
+        Assert.Equal({"Minimum 1 Units to refine"}, Messages)
+    End Sub
+
+    <Fact>
     Public Sub CalculateIskUsesThePriceBoxes()
         Dim Ice As TTMineralsI = Open()
         Run(Sub()

@@ -29,9 +29,11 @@ Public Class MineralsTests
     <InlineData(10, 0, "1000", "", "2,625")>
     <InlineData(4, 10, "1000", "", "2,362")>
     <InlineData(0, 0, "", "700", "1,745")>
+    <InlineData(0, 0, "-1000", "", "0")>
     Public Sub RefineAppliesStandingFeeTaxAndWholeBatches(ByVal standing As Decimal, ByVal tax As Decimal, ByVal grade0 As String, ByVal grade5 As String, ByVal tritanium As String)
         ' Standing 4 costs 5 - 4 * 0.75 = 2%; standing 10 would give -2.5, held at 0; a fee tax
-        ' replaces the standing's fee. 700 Concentrated Veldspar are 2 whole batches of 1050.
+        ' replaces the standing's fee. 700 Concentrated Veldspar are 2 whole batches of 1050; a
+        ' negative amount is no batch.
         Dim Minerals As TTMineralsM = Open()
         Run(Sub()
                 Minerals.MStationStandingBox.Value = standing
