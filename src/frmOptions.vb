@@ -42,14 +42,14 @@ Public Class frmOptions
         Dim lgNames As New List(Of String)
 
         ' A missing lang folder throws here, outside the per-file Try.
-        For Each froopy As String In Directory.GetFiles(Application.StartupPath & "\lang\", "*.xml")
+        For Each langFile As String In Directory.GetFiles(Application.StartupPath & "\lang\", "*.xml")
             Try
-                Dim xmlRDthing As New XmlDocument
-                xmlRDthing.Load(froopy)
+                Dim langXml As New XmlDocument
+                langXml.Load(langFile)
                 ' Files that fail to load, or lack emt/lang/lg1 whose text is exactly "EMT", are
                 ' skipped silently.
-                If xmlRDthing("emt")("lang")("lg1").InnerXml = "EMT" Then
-                    lgNames.Add(Path.GetFileNameWithoutExtension(froopy))
+                If langXml("emt")("lang")("lg1").InnerXml = "EMT" Then
+                    lgNames.Add(Path.GetFileNameWithoutExtension(langFile))
                 End If
             Catch ex As Exception
 
@@ -99,14 +99,14 @@ Public Class frmOptions
     Private Sub CheckBoxToolTips_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBoxToolTips.CheckedChanged
     End Sub
 
-    Private Sub butRefreshDir_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles butSaveLang.Click
+    Private Sub butSaveLang_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles butSaveLang.Click
         Dim selLang As String = comboLang.Text
-        Dim froopy() As String = Directory.GetFiles(Application.StartupPath & "\lang\", "*.xml")
+        Dim langFiles() As String = Directory.GetFiles(Application.StartupPath & "\lang\", "*.xml")
 
-        For i As Integer = 0 To froopy.Length - 1
-            froopy(i) = Path.GetFileNameWithoutExtension(froopy(i))
+        For i As Integer = 0 To langFiles.Length - 1
+            langFiles(i) = Path.GetFileNameWithoutExtension(langFiles(i))
         Next
-        comboLang.DataSource() = froopy
+        comboLang.DataSource() = langFiles
 
         Dim dirlang As String = ""
         dirlang = Application.StartupPath.ToString & "\lang\"
