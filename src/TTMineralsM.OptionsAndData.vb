@@ -8,29 +8,29 @@ Partial Public Class TTMineralsM
    ''' </summary>
    Sub TooltipSet()
       If MMShowTT.Checked = True Then
-            ToolTip.SetToolTip(Me.MStationStandingBox, CStr(lg55))
-            ToolTip.SetToolTip(Me.MStationEquipBox, CStr(lg56))
-            ToolTip.SetToolTip(Me.MRefLvlBox, CStr(lg57))
-            ToolTip.SetToolTip(Me.MRefEffBox, CStr(lg58))
-            ToolTip.SetToolTip(Me.MResetButton, CStr(lg54))
-            ToolTip.SetToolTip(Me.MRefineButton, CStr(lg60))
-            ToolTip.SetToolTip(Me.gboxResultWindowM, CStr(lg62))
-            ToolTip.SetToolTip(Me.MVeldSkillBox, CStr(lg64))
-            ToolTip.SetToolTip(Me.MScorSkillBox, CStr(lg65))
-            ToolTip.SetToolTip(Me.MPyroSkillBox, CStr(lg66))
-            ToolTip.SetToolTip(Me.MPlagioSkillBox, CStr(lg67))
-            ToolTip.SetToolTip(Me.MKernSkillBox, CStr(lg68))
-            ToolTip.SetToolTip(Me.MOmberSkillBox, CStr(lg69))
-            ToolTip.SetToolTip(Me.MJaspetSkillBox, CStr(lg70))
-            ToolTip.SetToolTip(Me.MHemoSkillBox, CStr(lg71))
-            ToolTip.SetToolTip(Me.MHedbeSkillBox, CStr(lg72))
-            ToolTip.SetToolTip(Me.MGneissSkillBox, CStr(lg73))
-            ToolTip.SetToolTip(Me.MOchreSkillBox, CStr(lg74))
-            ToolTip.SetToolTip(Me.MSpodSkillBox, CStr(lg75))
-            ToolTip.SetToolTip(Me.MCrokSkillBox, CStr(lg76))
-            ToolTip.SetToolTip(Me.MBistotSkillBox, CStr(lg77))
-            ToolTip.SetToolTip(Me.MArkoSkillBox, CStr(lg78))
-            ToolTip.SetToolTip(Me.MMercoSkillBox, CStr(lg79))
+            ToolTip.SetToolTip(Me.MStationStandingBox, lg55)
+            ToolTip.SetToolTip(Me.MStationEquipBox, lg56)
+            ToolTip.SetToolTip(Me.MRefLvlBox, lg57)
+            ToolTip.SetToolTip(Me.MRefEffBox, lg58)
+            ToolTip.SetToolTip(Me.MResetButton, lg54)
+            ToolTip.SetToolTip(Me.MRefineButton, lg60)
+            ToolTip.SetToolTip(Me.gboxResultWindowM, lg62)
+            ToolTip.SetToolTip(Me.MVeldSkillBox, lg64)
+            ToolTip.SetToolTip(Me.MScorSkillBox, lg65)
+            ToolTip.SetToolTip(Me.MPyroSkillBox, lg66)
+            ToolTip.SetToolTip(Me.MPlagioSkillBox, lg67)
+            ToolTip.SetToolTip(Me.MKernSkillBox, lg68)
+            ToolTip.SetToolTip(Me.MOmberSkillBox, lg69)
+            ToolTip.SetToolTip(Me.MJaspetSkillBox, lg70)
+            ToolTip.SetToolTip(Me.MHemoSkillBox, lg71)
+            ToolTip.SetToolTip(Me.MHedbeSkillBox, lg72)
+            ToolTip.SetToolTip(Me.MGneissSkillBox, lg73)
+            ToolTip.SetToolTip(Me.MOchreSkillBox, lg74)
+            ToolTip.SetToolTip(Me.MSpodSkillBox, lg75)
+            ToolTip.SetToolTip(Me.MCrokSkillBox, lg76)
+            ToolTip.SetToolTip(Me.MBistotSkillBox, lg77)
+            ToolTip.SetToolTip(Me.MArkoSkillBox, lg78)
+            ToolTip.SetToolTip(Me.MMercoSkillBox, lg79)
             ' The 0, 5 and 10 boxes of each ore map to its base, second and third named variant,
             ' in that order.
             ToolTip.SetToolTip(Me.MVeld0Box, "Veldspar")
@@ -81,8 +81,8 @@ Partial Public Class TTMineralsM
             ToolTip.SetToolTip(Me.MMerco0Box, "Mercoxit")
             ToolTip.SetToolTip(Me.MMerco5Box, "Magma Mercoxit")
             ToolTip.SetToolTip(Me.MMerco10Box, "Vitreous Mercoxit")
-            ToolTip.SetToolTip(Me.MMFeeTaxBox, CStr(lg85))
-            ToolTip.SetToolTip(Me.ButonCalculIsk, CStr(lg63))
+            ToolTip.SetToolTip(Me.MMFeeTaxBox, lg85)
+            ToolTip.SetToolTip(Me.ButonCalculIsk, lg63)
          End If
    End Sub
 
@@ -128,7 +128,7 @@ Partial Public Class TTMineralsM
             .ShowReadOnly = False
             .ReadOnlyChecked = False
             .InitialDirectory = StartPath
-            .Title = CStr(lg81)
+            .Title = lg81
             .ValidateNames = True
             If .ShowDialog = Windows.Forms.DialogResult.OK Then
                Try
@@ -138,15 +138,15 @@ Partial Public Class TTMineralsM
                End Try
             End If
          End With
-      Catch tmpex As Exception
-         MsgBox(tmpex.Message, CType(MsgBoxStyle.OkOnly + MsgBoxStyle.Exclamation, MsgBoxStyle), frmMainMDI.Text)
+      Catch ex As Exception
+         MsgBox(ex.Message, MsgBoxStyle.OkOnly + MsgBoxStyle.Exclamation, frmMainMDI.Text)
       End Try
       Call frmMainMDI.Lang()
       ' This runs after frmMainMDI.Lang(), so lg2 is read after that call. If lg2 is not a valid
       ' culture name, its error is shown and the culture is kept. The new culture changes how this
       ' thread formats and parses numbers in CStr, CDec and similar conversions.
       Try
-         System.Threading.Thread.CurrentThread.CurrentCulture = New System.Globalization.CultureInfo(CStr(lg2))
+         System.Threading.Thread.CurrentThread.CurrentCulture = New System.Globalization.CultureInfo(lg2)
       Catch ex As ArgumentException
          MsgBox(ex.Message, MsgBoxStyle.Exclamation, frmMainMDI.Text)
       End Try
