@@ -8,11 +8,7 @@ Public Class TTMineralsI
  ByVal e As System.EventArgs) Handles MyBase.Load
         ' The culture is set before LoadDataSI so the stored prices, assigned as text, are read
         ' with that culture.
-        Try
-            Thread.CurrentThread.CurrentCulture = New CultureInfo(lg2)
-        Catch ex As ArgumentException
-            MsgBox(ex.Message, MsgBoxStyle.Exclamation, frmMainMDI.Text)
-        End Try
+        frmMainMDI.SetCulture()
         ' LoadConfig sets the Show/Hide checks that ToolTipSet reads, and sets ChoosedLang before
         ' frmMainMDI.Lang is called.
         LoadConfig()
@@ -149,11 +145,7 @@ Public Class TTMineralsI
         End Try
         ' This runs even when the dialog is cancelled, reapplying whatever ChoosedLang holds.
         frmMainMDI.Lang()
-        Try
-            Thread.CurrentThread.CurrentCulture = New CultureInfo(lg2)
-        Catch ex As ArgumentException
-            MsgBox(ex.Message, MsgBoxStyle.Exclamation, frmMainMDI.Text)
-        End Try
+        frmMainMDI.SetCulture()
         LangSI()
         ToolTipSet()
     End Sub

@@ -9,11 +9,7 @@ Partial Public Class TTMineralsM
         ' "##,0.00" take their group and decimal separators from it. For example, 1234567 with
         ' "##,0 " gives "1,234,567 " under en-US and "1.234.567 " under de-DE. If lg2 is not a
         ' known culture name, its error is shown and the report keeps the current culture.
-        Try
-            System.Threading.Thread.CurrentThread.CurrentCulture = New System.Globalization.CultureInfo(lg2)
-        Catch ex As ArgumentException
-            MsgBox(ex.Message, MsgBoxStyle.Exclamation, frmMainMDI.Text)
-        End Try
+        frmMainMDI.SetCulture()
 
         ' This is called before any RT string is built, so the lines below read Participants,
         ' CorpTake and the Par/Corp amounts as they stand after this call.

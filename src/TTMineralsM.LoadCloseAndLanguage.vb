@@ -9,11 +9,7 @@ Partial Public Class TTMineralsM
 
 
         ' Load language
-        Try
-            Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo(lg2)
-        Catch ex As ArgumentException
-            MsgBox(ex.Message, MsgBoxStyle.Exclamation, frmMainMDI.Text)
-        End Try
+        frmMainMDI.SetCulture()
         ' Culture is set from lg2 before anything else runs. LoadConfig, the language pass and the
         ' data load all come before LangMM, which only copies the current lg strings into labels,
         ' so the labels show whatever those strings hold at that moment.

@@ -145,11 +145,7 @@ Partial Public Class TTMineralsM
       ' This runs after frmMainMDI.Lang(), so lg2 is read after that call. If lg2 is not a valid
       ' culture name, its error is shown and the culture is kept. The new culture changes how this
       ' thread formats and parses numbers in CStr, CDec and similar conversions.
-      Try
-         System.Threading.Thread.CurrentThread.CurrentCulture = New System.Globalization.CultureInfo(lg2)
-      Catch ex As ArgumentException
-         MsgBox(ex.Message, MsgBoxStyle.Exclamation, frmMainMDI.Text)
-      End Try
+      frmMainMDI.SetCulture()
       Call LangMM()
       Call TooltipSet()
    End Sub

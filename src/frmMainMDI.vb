@@ -194,11 +194,7 @@ Public Class frmMainMDI
             ' lg2 is filled by the recursive call above, so the language file's second line should
             ' be a culture name; otherwise the current culture is kept. The culture is only set on
             ' this first-run path.
-            Try
-                Threading.Thread.CurrentThread.CurrentCulture = New System.Globalization.CultureInfo(lg2)
-            Catch ex As ArgumentException
-                MsgBox(ex.Message, MsgBoxStyle.Exclamation, frmMainMDI.Text)
-            End Try
+            SetCulture()
 
         Else
             Try
@@ -381,6 +377,17 @@ Public Class frmMainMDI
                 Call DataErr()
             End Try
         End If
+    End Sub
+
+
+    ' Sets the thread's culture from the language file's second line, lg2. A name that is not a
+    ' culture is reported and the current culture is kept.
+    Public Shared Sub SetCulture()
+        Try
+            Threading.Thread.CurrentThread.CurrentCulture = New System.Globalization.CultureInfo(lg2)
+        Catch ex As ArgumentException
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, frmMainMDI.Text)
+        End Try
     End Sub
 
 

@@ -4,11 +4,7 @@ Imports System.Globalization
 Public Class frmResultMText
     Public Sub frmResultMText_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Sets the culture for the whole UI thread, not only this form.
-        Try
-            Thread.CurrentThread.CurrentCulture = New CultureInfo(lg2)
-        Catch ex As ArgumentException
-            MsgBox(ex.Message, MsgBoxStyle.Exclamation, frmMainMDI.Text)
-        End Try
+        frmMainMDI.SetCulture()
         ResultTextBox.Text = ResultText
     End Sub
 End Class
