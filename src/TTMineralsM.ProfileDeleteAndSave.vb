@@ -137,7 +137,7 @@ Partial Public Class TTMineralsM
         dtr2.Item("skBistot") = MBistotSkillBox.Text
         dtr2.Item("skArkonor") = MArkoSkillBox.Text
         dtr2.Item("skMercoxit") = MMercoSkillBox.Text
-        dtr2.Item("skStanding") = MStationStandingBox.Text
+        dtr2.Item("skStanding") = MStationStandingBox.Value
 
 
         dts2.Tables("tblNick").Rows.Add(dtr2)

@@ -199,6 +199,7 @@ Partial Public Class TTMineralsM
         MBistotSkillBox.Text = CStr(dtt2.Rows(rownum2).Item("skBistot"))
         MArkoSkillBox.Text = CStr(dtt2.Rows(rownum2).Item("skArkonor"))
         MMercoSkillBox.Text = CStr(dtt2.Rows(rownum2).Item("skMercoxit"))
+        MStationStandingBox.Value = CDec(dtt2.Rows(rownum2).Item("skStanding"))
 
 
         ' CByte throws on DBNull, on non-numeric values and on anything outside 0 to 255. The text
@@ -349,10 +350,9 @@ Partial Public Class TTMineralsM
         dtr2.Item("skArkonor") = MArkoSkillBox.Text
         dtr2.Item("skMercoxit") = MMercoSkillBox.Text
 
-        ' skStanding is written from MStationStandingBox, but ShowSkill never loads that box.
-        ' Saving therefore stores whatever the box currently holds, even if it came from another
-        ' pilot.
-        dtr2.Item("skStanding") = MStationStandingBox.Text
+        ' skStanding is written from MStationStandingBox, which ShowSkill loads with the pilot's
+        ' standing. Its Value is a number, so the column reads it whatever the culture.
+        dtr2.Item("skStanding") = MStationStandingBox.Value
 
         '--- Persist our data back to our database.
 

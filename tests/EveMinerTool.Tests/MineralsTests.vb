@@ -122,6 +122,9 @@ Public Class MineralsTests
 
     <Fact>
     Public Sub ProfilesAreAddedModifiedBrowsedAndDeleted()
+        ' A French system with the English language file: the standing box shows 4.50, which
+        ' the profiles' table, made under the system's culture, can't read as text.
+        Run(Sub() Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("fr-FR"))
         Dim Minerals As TTMineralsM = Open()
         Run(Sub()
                 Profile(Minerals, "Alpha", "3")
@@ -130,10 +133,12 @@ Public Class MineralsTests
                 Assert.Equal("", Minerals.nickBox.Text)
                 Profile(Minerals, "Beta", "1")
                 Minerals.OK_Button.PerformClick()
+                Minerals.MStationStandingBox.Value = 4.5D
                 Profile(Minerals, "Gamma", "2")
-                ' After each Save the first profile is shown.
+                ' After each Save the first profile is shown, with its own standing.
                 Assert.Equal("Alpha", Minerals.nickBox.Text)
                 Assert.Equal("3", Minerals.MVeldSkillBox.Text)
+                Assert.Equal(0D, Minerals.MStationStandingBox.Value)
 
                 Minerals.nextButt.PerformClick()
                 Assert.Equal("Beta", Minerals.nickBox.Text)
@@ -156,6 +161,7 @@ Public Class MineralsTests
                 Assert.Equal("Alpha", Minerals.nickBox.Text)
             End Sub)
         Assert.Equal({"Alpha", "Gamma"}, StoredNicks)
+        Assert.Equal(4.5, StoredTable("tblNick").Rows(1)("skStanding"))
     End Sub
 
     <Fact>
